@@ -35,6 +35,45 @@ Partial Public Class Main
 
 
     ''' <summary>
+    ''' Writes both names, upper-cased and space padded to 16, to EEPROM 33319 in one report. A
+    ''' name may hold only spaces, letters and numbers of the tester's character set.
+    ''' </summary>
+    Private Sub Button_Name_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Name.Click
+        Dim name As String = TextBox_First.Text.ToUpper().PadRight(16).Substring(0, 16) & TextBox_Last.Text.ToUpper().PadRight(16).Substring(0, 16)
+        Dim length As UInteger
+        Dim i As Integer
+
+        For Each character As Char In name
+            If character <> " "c And Not (Char.IsLetterOrDigit(character) And Tester_value(character) <> 255) Then
+                Label_personal_status.Text = "Invalid character!"
+                Exit Sub
+            End If
+        Next
+        Label_work_per.Show()
+        PictureBox_work_per.Show()
+        disable_diag()
+        For i = 0 To 31
+            BufferOut(i) = Tester_value(name(i))
+        Next
+        address_convert(33319, BufferOut(34), BufferOut(33))
+        BufferOut(35) = 1
+        BufferOut(32) = 32
+        buffercheck = 0
+        AHid_Write(IntfTrans, BufferOut, 36, length)
+        While buffercheck = 0
+            Application.DoEvents()
+        End While
+        enable_diag()
+        Label_work_per.Hide()
+        PictureBox_work_per.Hide()
+        If buffercheck = 1 Then
+            Label_personal_status.Text = "Name saved!"
+        Else
+            Label_personal_status.Text = "Saving failed!"
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Needs tester software version 12 or later. Saves the enabled grains, then clears the grid
     ''' and reloads device info and the grain list, so the grid shows what the tester now holds. The
     ''' success box appears only when the save returned True.
@@ -83,6 +122,149 @@ Partial Public Class Main
 
         End If
 
+    End Sub
+#End Region
+#Region " USB "
+    ''' <summary>
+    ''' Starts the HID library for this window, registers both interfaces and looks for the tester.
+    ''' </summary>
+    Private Sub Main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Label_work_per.Hide()
+        PictureBox_work_per.Hide()
+        Label_working.Hide()
+        PictureBox_gears.Hide()
+        AHid_Init(Me.Handle, New Byte() {})
+        AHid_Register(IntfRec, Vid, Pid, InterfaceNumber, ReportId, ReportSize, ReportTypeRec)
+        AHid_Register(IntfTrans, Vid, Pid, InterfaceNumber, ReportId, ReportSize, ReportTypeTrans)
+        If AHid_Find(IntfRec) = AHID_OK Then
+            Device_connected()
+        Else
+            TextBox_USB.Text = "Waiting for Device!"
+        End If
+        AHid_Request(IntfRec)
+    End Sub
+
+    Private Sub Device_connected()
+        TextBox_USB.Text = "Device Connected!"
+        Connected = True
+        Timer_load.Enabled = True
+    End Sub
+
+    Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
+        Select Case m.Msg
+            Case WM_DEVICECHANGE
+                Select Case AHid_Attached(IntfRec, m.WParam.ToInt32(), m.LParam.ToInt32())
+                    Case AHID_DEVICE_ATTACHED
+                        Device_connected()
+                    Case AHID_DEVICE_REMOVED
+                        TextBox_USB.Text = "Device Disconnected!"
+                        Connected = False
+                        TabControl.SelectedTab = Connect_tab
+                End Select
+            Case AHID_DATARECEIVED
+                Dim bytesIn As UInteger
+                AHid_Read(IntfRec, BufferIn, 36, bytesIn)
+                Report_received()
+                AHid_Request(IntfRec)
+        End Select
+        MyBase.WndProc(m)
+    End Sub
+
+    ''' <summary>
+    ''' Handles one report from the tester; byte 35 is the command it answers.
+    ''' </summary>
+    Private Sub Report_received()
+        Select Case BufferIn(35)
+            Case 1
+                buffercheck = If(buffer_check(), 1, 2)
+            Case 2
+                exteedata_received = True
+            Case 3
+                DataGridView_Grain.Rows.Add(False, BufferIn(0), Tester_text(1, 16), BufferIn(17) * 256 + BufferIn(18), If(BufferIn(19) > 127, BufferIn(19) - 256, BufferIn(19)), Format((BufferIn(20) * 256 + BufferIn(21)) / 10, "0.0"))
+                grain_ctr = grain_ctr + 1
+                If grain_ctr > grains_total Then
+                    completed = True
+                End If
+            Case 4
+                TextBox_First.Text = Tester_text(0, 16).Trim()
+                TextBox_Last.Text = Tester_text(16, 16).Trim()
+                completed = True
+            Case 7
+                current_software_model = CStr(BufferIn(0) * 256 + BufferIn(1))
+                current_software_version = CStr(BufferIn(2))
+                current_grain_model = CStr(BufferIn(3) * 256 + BufferIn(4))
+                current_grain_version = CStr(BufferIn(5))
+                serialnumber = BufferIn(6) * 256 + BufferIn(7)
+                month = BufferIn(8)
+                day = BufferIn(9)
+                year = BufferIn(10)
+                language = BufferIn(11)
+                char_set = BufferIn(12)
+                grains_total = BufferIn(13)
+                grains_max = BufferIn(14)
+                completed = True
+            Case 8
+                ' The layout that service.send_diag_data sends on.
+                TextBox_Cell.Text = BufferIn(3) * 256 + BufferIn(2)
+                TextBox_Celladj.Text = BufferIn(16)
+                TextBox_Cellref.Text = BufferIn(5) * 256 + BufferIn(4)
+                TextBox_celltemp.Text = Format((BufferIn(1) * 256 + BufferIn(0)) / 10, "0.0") & "C"
+                TextBox_sysbat.Text = BufferIn(9) * 256 + BufferIn(8)
+                TextBox_backbat.Text = BufferIn(7) * 256 + BufferIn(6)
+                TextBox_High_Offset.Text = BufferIn(17)
+                TextBox_High_Ref.Text = BufferIn(18) * 256 + BufferIn(19)
+                TextBox_Open_Offset.Text = BufferIn(20)
+                TextBox_Open_Ref.Text = BufferIn(21) * 256 + BufferIn(22)
+                TextBox_Temp_Ref.Text = BufferIn(23) * 256 + BufferIn(24)
+                PictureBox_Left.Visible = (BufferIn(10) = 1)
+                PictureBox_Right.Visible = (BufferIn(11) = 1)
+                PictureBox_Down.Visible = (BufferIn(12) = 1)
+                PictureBox_Up.Visible = (BufferIn(13) = 1)
+                PictureBox_On.Visible = (BufferIn(14) = 1)
+                PictureBox_Center.Visible = (BufferIn(15) = 1)
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' The text of count character values of BufferIn from first, in the tester's character set.
+    ''' </summary>
+    Private Function Tester_text(ByVal first As Integer, ByVal count As Integer) As String
+        Dim text As String = ""
+        For i = first To first + count - 1
+            text = text & If(char_set = 1, Chr(BufferIn(i)), value_to_utf8(BufferIn(i)))
+        Next
+        Return text
+    End Function
+
+    ''' <summary>
+    ''' The tester's character value of a character, or 255 when its character set lacks it.
+    ''' </summary>
+    Private Function Tester_value(ByVal character As String) As Byte
+        If char_set = 1 Then
+            Return If(AscW(character) < 128, AscW(character), 255)
+        End If
+        Return utf8_to_value(character)
+    End Function
+#End Region
+#Region " Tabs "
+    ''' <summary>
+    ''' Until the tester is connected only the Connection tab can be selected, and during an
+    ''' update the current tab can't be left.
+    ''' </summary>
+    Private Sub TabControl_Selecting(ByVal sender As Object, ByVal e As System.Windows.Forms.TabControlCancelEventArgs) Handles TabControl.Selecting
+        If Not Connected Then
+            e.Cancel = e.TabPage IsNot Connect_tab
+        ElseIf tab_lock = grn_update Or tab_lock = sft_update Then
+            e.Cancel = True
+        End If
+    End Sub
+
+    Private Sub TabControl_Selected(ByVal sender As Object, ByVal e As System.Windows.Forms.TabControlEventArgs) Handles TabControl.Selected
+        If e.TabPage Is Grain_tab Then
+            Startup_Grain_Updates()
+        ElseIf e.TabPage Is Software_tab Then
+            Startup_Software_Updates()
+        End If
     End Sub
 #End Region
 #Region " Timers "
