@@ -7,5 +7,5 @@ dotnet build tests/MTPROPLUS.Tests -c Release -nologo -v q
 if [ "${1:-}" = test ]; then
   packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
   MONO_IOMAP=all xvfb-run -a mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
-    tests/MTPROPLUS.Tests/bin/Release/net48/MTPROPLUS.Tests.dll
+    tests/MTPROPLUS.Tests/bin/Release/net48/MTPROPLUS.Tests.dll -noshadow
 fi

@@ -38,6 +38,7 @@ static Window window;
 static Atom post_atom;
 static int started, present, diag_on, requested;
 static unsigned char queue[QUEUE][REPORT];
+static XErrorHandler program_errors;
 static int queue_head, queue_count;
 
 static const char *setting(const char *name, const char *fallback)
@@ -60,6 +61,12 @@ static int state_io(long offset, unsigned char *data, size_t count, int write)
              (write ? fwrite(data, 1, count, file) : fread(data, 1, count, file)) == count;
     ok = (fclose(file) == 0) && ok;
     return ok;
+}
+
+/* A message to a window that is gone is dropped; other displays' errors go to the program's handler. */
+static int error_handler(Display *from, XErrorEvent *error)
+{
+    return from == display ? 0 : program_errors ? program_errors(from, error) : 0;
 }
 
 /* Posts a message to the window; called with lock held. */
@@ -134,6 +141,8 @@ int AHid_Init(void *wnd, unsigned char *key)
     if (!display && !(display = XOpenDisplay(NULL))) {
         result = AHID_OTHER_ERROR;
     } else {
+        if (!started)
+            program_errors = XSetErrorHandler(error_handler);
         post_atom = XInternAtom(display, "_SWF_PostMessageAtom", False);
         window = (Window)wnd;
         queue_count = 0;

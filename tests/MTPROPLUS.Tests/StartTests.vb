@@ -4,6 +4,9 @@ Public Class StartTests
     Public Sub Start_opens_the_main_window_with_its_six_tabs()
         Dim tabs As String = Nothing
         OnUi(Sub()
+                 For Each open_form In Application.OpenForms.Cast(Of Form)().ToList()
+                     open_form.Close()
+                 Next
                  Dim app As New Global.MTPRO_PLUS.My.MyApplication
                  Dim look As EventHandler = Sub()
                                                 Dim main = Application.OpenForms.OfType(Of Global.MTPRO_PLUS.Main)().FirstOrDefault()
