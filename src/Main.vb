@@ -267,6 +267,213 @@ Partial Public Class Main
         End If
     End Sub
 #End Region
+#Region " Grain Scale Updates "
+    Private Sub Button_Grain_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Grain.Click
+        Button_Grain.Enabled = False
+        Label_Grain_Error1.Hide()
+        PictureBox_Sat.Show()
+        Label_Grain_Checking.Show()
+        ftp_timeout = 0
+        Timer_Grain_Check.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Each tick is one try at the update server; three failed tries end the check.
+    ''' </summary>
+    Private Sub Timer_Grain_Check_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_Grain_Check.Tick
+        Label_Grain_Checking.Text = Label_Grain_Checking.Text & "."
+        ftp_connect()
+        Dim result As Integer = ftp_scale_check()
+        If result = Error_Updates Then
+            ftp_timeout = ftp_timeout + 1
+            If ftp_timeout < 3 Then
+                Exit Sub
+            End If
+        End If
+        Timer_Grain_Check.Enabled = False
+        PictureBox_Sat.Hide()
+        Label_Grain_Checking.Hide()
+        If result = Error_Updates Then
+            Label_Grain_Error1.Show()
+            Button_Grain.Enabled = True
+            Exit Sub
+        End If
+        GroupBox_Grain_information.Show()
+        Label_Grain_Update.Show()
+        If result = Yes_Updates Then
+            Label_Grain_Update.Text = "A grain scale update is available. Would you like to update?"
+            Button_Grain_Yes.Show()
+            Button_Grain_No.Show()
+        Else
+            Label_Grain_Update.Text = "Your grain scales are up to date."
+            Button_Grain_Ok.Show()
+        End If
+    End Sub
+
+    Private Sub Button_Grain_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Grain_Yes.Click
+        Button_Grain_Yes.Hide()
+        Button_Grain_No.Hide()
+        GroupBox_Grain_Warning.Show()
+    End Sub
+
+    Private Sub Button_Grain_Warn_Ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Grain_Warn_Ok.Click
+        GroupBox_Grain_Warning.Hide()
+        Label_grain_Status.Text = ""
+        Label_Grain_update_options.Show()
+        Button_grain_update.Show()
+        Button_Grain_update_cancel.Show()
+        ProgressBar_Grain_Update.Value = 0
+        GroupBox_Grain_Update.Show()
+    End Sub
+
+    Private Sub Button_grain_update_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_grain_update.Click
+        AhidDevice.tab_lock = grn_update
+        Button_grain_update.Enabled = False
+        Button_Grain_update_cancel.Enabled = False
+        Label_grain_Status.Text = "Updating..."
+        Write_to_EEprom()
+        Button_grain_update.Enabled = True
+        Button_Grain_update_cancel.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Ends an update: the download is deleted and the tester's new grains are read back.
+    ''' </summary>
+    Private Sub Button_grain_update_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_grain_update_ok.Click
+        Delete_Update(grain_update_filename)
+        UsbDiagnostics.get_info()
+        MTPRO_PLUS.grain.update_eeprom()
+        Load_textboxes()
+        Startup_Grain_Updates()
+    End Sub
+
+    ''' <summary>
+    ''' No, Cancel and Ok go back to the check and delete any download.
+    ''' </summary>
+    Private Sub Grain_update_back(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Grain_No.Click, Button_Grain_Warn_Cancel.Click, Button_Grain_update_cancel.Click, Button_Grain_Ok.Click
+        Delete_Update(grain_update_filename)
+        Startup_Grain_Updates()
+    End Sub
+#End Region
+#Region " Software Updates "
+    Private Sub Button_CHK_Soft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_CHK_Soft.Click
+        Button_CHK_Soft.Enabled = False
+        Label_Soft_Error1.Hide()
+        PictureBox_Soft_Sat.Show()
+        Label_Soft_checking.Show()
+        ftp_timeout = 0
+        Timer_Software_Check.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Each tick is one try at the update server; three failed tries end the check.
+    ''' </summary>
+    Private Sub Timer_Software_Check_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_Software_Check.Tick
+        Label_Soft_checking.Text = Label_Soft_checking.Text & "."
+        ftp_connect()
+        Dim result As Integer = ftp_software_check()
+        If result = Error_Updates Then
+            ftp_timeout = ftp_timeout + 1
+            If ftp_timeout < 3 Then
+                Exit Sub
+            End If
+        End If
+        Timer_Software_Check.Enabled = False
+        PictureBox_Soft_Sat.Hide()
+        Label_Soft_checking.Hide()
+        If result = Error_Updates Then
+            Label_Soft_Error1.Show()
+            Button_CHK_Soft.Enabled = True
+            Exit Sub
+        End If
+        GroupBox_Soft_information.Show()
+        Label_Soft_update.Show()
+        If result = Yes_Updates Then
+            Label_Soft_update.Text = "A software update is available. Would you like to update?"
+            Button_Soft_Yes.Show()
+            Button_Soft_No.Show()
+        Else
+            Label_Soft_update.Text = "Your software is up to date."
+            Button_Soft_Ok.Show()
+        End If
+    End Sub
+
+    Private Sub Button_Soft_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Soft_Yes.Click
+        Button_Soft_Yes.Hide()
+        Button_Soft_No.Hide()
+        GroupBox_Soft_Update.Show()
+    End Sub
+
+    Private Sub Button_SFT_Update_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SFT_Update.Click
+        AhidDevice.tab_lock = sft_update
+        Button_SFT_Update.Hide()
+        Label_Soft_Status.Text = "Looking for the tester..."
+        HidBootLoader = New HIDBootLib.Class1
+        AhidDevice.update_timeout = 0
+        Timer_update_timeout.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Looks for the tester's bootloader once a tick; when it answers, the software is erased,
+    ''' written and verified. Ten ticks without it, or a failed step, offer Retry.
+    ''' </summary>
+    Private Sub Timer_update_timeout_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_update_timeout.Tick
+        AhidDevice.update_timeout = AhidDevice.update_timeout + 1
+        If Not HidBootLoader.Open(Bootloader_VID, Bootloader_PID) Then
+            If AhidDevice.update_timeout >= 10 Then
+                Timer_update_timeout.Enabled = False
+                Label_Soft_Status.Text = "Tester not found! Hold down ""ENTER"" and click ""Retry""."
+                Button_SFT_Retry.Show()
+            End If
+            Exit Sub
+        End If
+        Timer_update_timeout.Enabled = False
+        Button_SFT_Retry.Hide()
+        ProgressBar_Soft_update.Value = 1
+        Label_Soft_Status.Text = "Erasing..."
+        If Not HidBootLoader.EraseFlash() Then
+            Software_update_failed("Erasing failed!")
+            Exit Sub
+        End If
+        ProgressBar_Soft_update.Value = 2
+        Label_Soft_Status.Text = "Writing..."
+        If Not HidBootLoader.WriteHex(software_update_filename) Then
+            Software_update_failed("Writing failed!")
+            Exit Sub
+        End If
+        ProgressBar_Soft_update.Value = 3
+        Label_Soft_Status.Text = "Verifying..."
+        If Not HidBootLoader.VerifyHex(software_update_filename) Then
+            Software_update_failed("Verifying failed!")
+            Exit Sub
+        End If
+        ProgressBar_Soft_update.Value = 4
+        Label_Soft_Status.Text = "Update complete!"
+        Label_Soft_inst1.Hide()
+        Label_Soft_inst2.Show()
+        Button_SFT_Cancel.Hide()
+        Button_SFT_Ok.Show()
+    End Sub
+
+    Private Sub Software_update_failed(ByVal message As String)
+        Label_Soft_Status.Text = message & " Click ""Retry"" to try again."
+        Button_SFT_Retry.Show()
+    End Sub
+
+    Private Sub Button_SFT_Ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SFT_Ok.Click
+        HidBootLoader.Reset()
+        Software_update_back(sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' No, Cancel and Ok go back to the check and delete any download.
+    ''' </summary>
+    Private Sub Software_update_back(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Soft_No.Click, Button_SFT_Cancel.Click, Button_Soft_Ok.Click
+        Timer_update_timeout.Enabled = False
+        Delete_Update(software_update_filename)
+        Startup_Software_Updates()
+    End Sub
+#End Region
 #Region " Timers "
     ''' <summary>
     ''' Counts ticks for the wait loop in Button21_Click.
