@@ -18,10 +18,11 @@ Public Class SocketWrench
     Private client As TcpClient
 
     Public Sub Reset()
-        If client IsNot Nothing Then
-            client.Close()
-        End If
+        Dim closing = client
         client = Nothing
+        If closing IsNot Nothing Then
+            closing.Close()
+        End If
         Blocking = True
         Secure = False
         LastErrorString = ""
@@ -56,7 +57,7 @@ Public Class SocketWrench
     Private Sub Watch(ByVal tcp As TcpClient, ByVal context As SynchronizationContext)
         Try
             While tcp Is client
-                If tcp.Client.Poll(200000, SelectMode.SelectRead) Then
+                If tcp.Client.Poll(200000, SelectMode.SelectRead) And tcp Is client Then
                     If tcp.Client.Available = 0 Then
                         context.Post(Sub(state) RaiseEvent OnDisconnect(Me, EventArgs.Empty), Nothing)
                         Exit While

@@ -60,9 +60,10 @@ Module Tester
     End Function
 
     ''' <summary>
-    ''' Runs action while every message box that it opens is answered with OK; the captions.
+    ''' Runs action while every message box that it opens is answered with OK, until boxes were
+    ''' answered; their captions.
     ''' </summary>
-    Public Function Answering_boxes(ByVal action As Action) As List(Of String)
+    Public Function Answering_boxes(ByVal action As Action, Optional ByVal boxes As Integer = 1) As List(Of String)
         Dim captions As New List(Of String)
         Using answer As New Timer
             answer.Interval = 100
@@ -74,6 +75,7 @@ Module Tester
                                     End Sub
             answer.Start()
             action()
+            WaitFor(Function() captions.Count >= boxes)
         End Using
         Return captions
     End Function
