@@ -277,36 +277,40 @@ Partial Public Class Main
         Timer_Grain_Check.Enabled = True
     End Sub
 
-    ''' <summary>
-    ''' Each tick is one try at the update server; three failed tries end the check.
-    ''' </summary>
     Private Sub Timer_Grain_Check_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_Grain_Check.Tick
-        Label_Grain_Checking.Text = Label_Grain_Checking.Text & "."
         ftp_connect()
-        Dim result As Integer = ftp_scale_check()
+        Check_answered(ftp_scale_check(), Timer_Grain_Check, Label_Grain_Checking, PictureBox_Sat, Label_Grain_Error1, Button_Grain, GroupBox_Grain_information, Label_Grain_Update, "A grain scale update is available. Would you like to update?", "Your grain scales are up to date.", Button_Grain_Yes, Button_Grain_No, Button_Grain_Ok)
+    End Sub
+
+    ''' <summary>
+    ''' Ends one tick of an update check, which is one try at the update server: three failed tries
+    ''' show the failure message, an answer shows the versions with Yes and No, or with Ok.
+    ''' </summary>
+    Private Sub Check_answered(ByVal result As Integer, ByVal timer As Timer, ByVal checking As Label, ByVal satellite As PictureBox, ByVal failure As Label, ByVal check_button As Button, ByVal information As GroupBox, ByVal message As Label, ByVal available As String, ByVal up_to_date As String, ByVal yes As Button, ByVal no As Button, ByVal ok As Button)
+        checking.Text = checking.Text & "."
         If result = Error_Updates Then
             ftp_timeout = ftp_timeout + 1
             If ftp_timeout < 3 Then
                 Exit Sub
             End If
         End If
-        Timer_Grain_Check.Enabled = False
-        PictureBox_Sat.Hide()
-        Label_Grain_Checking.Hide()
+        timer.Enabled = False
+        satellite.Hide()
+        checking.Hide()
         If result = Error_Updates Then
-            Label_Grain_Error1.Show()
-            Button_Grain.Enabled = True
+            failure.Show()
+            check_button.Enabled = True
             Exit Sub
         End If
-        GroupBox_Grain_information.Show()
-        Label_Grain_Update.Show()
+        information.Show()
+        message.Show()
         If result = Yes_Updates Then
-            Label_Grain_Update.Text = "A grain scale update is available. Would you like to update?"
-            Button_Grain_Yes.Show()
-            Button_Grain_No.Show()
+            message.Text = available
+            yes.Show()
+            no.Show()
         Else
-            Label_Grain_Update.Text = "Your grain scales are up to date."
-            Button_Grain_Ok.Show()
+            message.Text = up_to_date
+            ok.Show()
         End If
     End Sub
 
@@ -365,37 +369,9 @@ Partial Public Class Main
         Timer_Software_Check.Enabled = True
     End Sub
 
-    ''' <summary>
-    ''' Each tick is one try at the update server; three failed tries end the check.
-    ''' </summary>
     Private Sub Timer_Software_Check_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_Software_Check.Tick
-        Label_Soft_checking.Text = Label_Soft_checking.Text & "."
         ftp_connect()
-        Dim result As Integer = ftp_software_check()
-        If result = Error_Updates Then
-            ftp_timeout = ftp_timeout + 1
-            If ftp_timeout < 3 Then
-                Exit Sub
-            End If
-        End If
-        Timer_Software_Check.Enabled = False
-        PictureBox_Soft_Sat.Hide()
-        Label_Soft_checking.Hide()
-        If result = Error_Updates Then
-            Label_Soft_Error1.Show()
-            Button_CHK_Soft.Enabled = True
-            Exit Sub
-        End If
-        GroupBox_Soft_information.Show()
-        Label_Soft_update.Show()
-        If result = Yes_Updates Then
-            Label_Soft_update.Text = "A software update is available. Would you like to update?"
-            Button_Soft_Yes.Show()
-            Button_Soft_No.Show()
-        Else
-            Label_Soft_update.Text = "Your software is up to date."
-            Button_Soft_Ok.Show()
-        End If
+        Check_answered(ftp_software_check(), Timer_Software_Check, Label_Soft_checking, PictureBox_Soft_Sat, Label_Soft_Error1, Button_CHK_Soft, GroupBox_Soft_information, Label_Soft_update, "A software update is available. Would you like to update?", "Your software is up to date.", Button_Soft_Yes, Button_Soft_No, Button_Soft_Ok)
     End Sub
 
     Private Sub Button_Soft_Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Soft_Yes.Click
