@@ -10,5 +10,10 @@ if [ "${1:-}" = test ]; then
   bash stubs/servers.sh "$updates"
   trap 'kill $(cat "$updates/servers.pid") 2>/dev/null || true' EXIT
   cd tests/MTPROPLUS.Tests/bin/Release/net48
-  MONO_IOMAP=all xvfb-run -a timeout 1200 mono xunit.console.exe MTPROPLUS.Tests.dll -noshadow -verbose
+  MONO_IOMAP=all xvfb-run -a timeout 1200 mono xunit.console.exe MTPROPLUS.Tests.dll -noshadow -verbose \
+    | tee test.log
+  sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\),.*/\1 \2 \3 \4/p' test.log |
+    while read -r total errors failed skipped; do
+      echo "$((total - errors - failed - skipped)) passed, $((errors + failed)) failed, $skipped skipped"
+    done
 fi
