@@ -1,7 +1,6 @@
 ' Stand-in for the tester's bootloader library HIDBootLib.dll (class Class1), which can't be had
 ' here. The tester is in its bootloader while ENTER (byte 15 of the sensor file AHID_DIAG, default
 ' tester.diag) is 1; its flash is the image file HIDBOOT_FLASH (default tester.flash).
-Imports System.Collections.Generic
 Imports System.IO
 
 Public Class Class1
