@@ -4,14 +4,13 @@ Module FirmwareUpdater
     Public WithEvents ftpClient As New FtpClient
 
     Public Sub ftp_connect()
-        If Not ftpClient.Connect Then
-            ftpClient.HostName = ftp_host
-            ftpClient.RemotePort = ftp_port
-            ftpClient.UserName = ftp_username
-            ftpClient.Password = ftp_password
-            ftpClient.Passive = True
-            ftpClient.Timeout = 15
-        End If
+        ftpClient.HostName = ftp_host
+        ftpClient.RemotePort = ftp_port
+        ftpClient.UserName = ftp_username
+        ftpClient.Password = ftp_password
+        ftpClient.Passive = True
+        ftpClient.Timeout = 15
+        ftpClient.Connect()
     End Sub
 
     Public Function ftp_scale_check() As Integer

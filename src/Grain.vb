@@ -18,8 +18,9 @@ Module grain
         BufferOut(33) = address_2
         ' A block is read as 32 bytes here and the remaining 20 after it, because 32 + 20 = 52.
         BufferOut(32) = 32
+        Dim sent As Date = Now
         grain_setup = AHid_Write(IntfTrans, BufferOut, 36, length)
-        While exteedata_received = False
+        While exteedata_received = False And reply_due(sent)
             Application.DoEvents()
         End While
         For i = 0 To 31
@@ -32,8 +33,9 @@ Module grain
         BufferOut(34) = address_1
         BufferOut(33) = address_2
         BufferOut(32) = 20
+        sent = Now
         grain_setup = AHid_Write(IntfTrans, BufferOut, 36, length)
-        While exteedata_received = False
+        While exteedata_received = False And reply_due(sent)
             Application.DoEvents()
         End While
         For i = 32 To 51
@@ -95,11 +97,12 @@ Module grain
         BufferOut(0) = j
         grains_max = j
         buffercheck = 0
+        Dim sent As Date = Now
         grain_setup = AHid_Write(IntfTrans, BufferOut, 36, length)
-        While buffercheck = 0
+        While buffercheck = 0 And reply_due(sent)
             Application.DoEvents()
         End While
-        If buffercheck = 2 Then
+        If buffercheck <> 1 Then
             ' A write error is only reported; the remaining writes still go ahead.
             MessageBox.Show("error writing to eeprom", "error", MessageBoxButtons.OK)
         End If
@@ -111,11 +114,12 @@ Module grain
         BufferOut(32) = 1
         BufferOut(0) = 1 'this denotes grain order is saved
         buffercheck = 0
+        sent = Now
         grain_setup = AHid_Write(IntfTrans, BufferOut, 36, length)
-        While buffercheck = 0
+        While buffercheck = 0 And reply_due(sent)
             Application.DoEvents()
         End While
-        If buffercheck = 2 Then
+        If buffercheck <> 1 Then
             MessageBox.Show("error writing to eeprom", "error", MessageBoxButtons.OK)
         End If
         ' The backup is written one byte per request, so this is 52 separate writes.
@@ -128,11 +132,12 @@ Module grain
             BufferOut(33) = address_2
             BufferOut(32) = 1
             buffercheck = 0
+            sent = Now
             grain_setup = AHid_Write(IntfTrans, BufferOut, 36, length)
-            While buffercheck = 0
+            While buffercheck = 0 And reply_due(sent)
                 Application.DoEvents()
             End While
-            If buffercheck = 2 Then
+            If buffercheck <> 1 Then
                 MessageBox.Show("error writing to eeprom", "error", MessageBoxButtons.OK)
             End If
             address = address + 1
@@ -156,8 +161,9 @@ Module grain
         BufferOut(34) = address_1
         BufferOut(33) = address_2
         BufferOut(32) = 32
+        Dim sent As Date = Now
         grain_setup = AHid_Write(IntfTrans, BufferOut, 36, length)
-        While exteedata_received = False
+        While exteedata_received = False And reply_due(sent)
             Application.DoEvents()
         End While
         For temp = 0 To 31
@@ -185,11 +191,12 @@ Module grain
             BufferOut(33) = address_2
             BufferOut(32) = 1
             buffercheck = 0
+            Dim sent As Date = Now
             grain_order_setup = AHid_Write(IntfTrans, BufferOut, 36, length)
-            While buffercheck = 0
+            While buffercheck = 0 And reply_due(sent)
                 Application.DoEvents()
             End While
-            If buffercheck = 2 Then
+            If buffercheck <> 1 Then
                 MessageBox.Show("error writing to eeprom", "error", MessageBoxButtons.OK)
             End If
             address = address + 1

@@ -59,8 +59,9 @@ Partial Public Class Main
         BufferOut(35) = 1
         BufferOut(32) = 32
         buffercheck = 0
+        Dim sent As Date = Now
         AHid_Write(IntfTrans, BufferOut, 36, length)
-        While buffercheck = 0
+        While buffercheck = 0 And reply_due(sent)
             Application.DoEvents()
         End While
         enable_diag()
@@ -248,14 +249,15 @@ Partial Public Class Main
 #End Region
 #Region " Tabs "
     ''' <summary>
-    ''' Until the tester is connected only the Connection tab can be selected, and during an
-    ''' update the current tab can't be left.
+    ''' During an update the current tab can't be left, even when the tester goes away (as it
+    ''' does for its bootloader); otherwise only the Connection tab can be selected until the tester
+    ''' is connected.
     ''' </summary>
     Private Sub TabControl_Selecting(ByVal sender As Object, ByVal e As System.Windows.Forms.TabControlCancelEventArgs) Handles TabControl.Selecting
-        If Not Connected Then
-            e.Cancel = e.TabPage IsNot Connect_tab
-        ElseIf tab_lock = grn_update Or tab_lock = sft_update Then
+        If tab_lock = grn_update Or tab_lock = sft_update Then
             e.Cancel = True
+        ElseIf Not Connected Then
+            e.Cancel = e.TabPage IsNot Connect_tab
         End If
     End Sub
 

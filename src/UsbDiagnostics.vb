@@ -23,7 +23,8 @@ Module UsbDiagnostics
     End Sub
     ''' <summary>
     ''' get_name, get_info and get_grains share one pattern: disable diagnostics, clear completed,
-    ''' send the command, pump messages until completed is set, then re-enable diagnostics.
+    ''' send the command, pump messages until completed is set or the reply is no longer due, then
+    ''' re-enable diagnostics.
     ''' </summary>
     Public Sub get_name()
         disable_diag()
@@ -35,9 +36,10 @@ Module UsbDiagnostics
         AhidDevice.BufferOut(35) = CByte(&H4)     'Command Location
         Dim bytesOut As UInteger
         Dim writeStatus As Integer
+        Dim sent As Date = Now
         writeStatus = AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, 36, bytesOut)
 
-        While AhidDevice.completed = False                'waits for the completed flage from usb read routine
+        While AhidDevice.completed = False And reply_due(sent)                'waits for the completed flage from usb read routine
             System.Windows.Forms.Application.DoEvents() 'Keeps form active
         End While
 
@@ -52,9 +54,10 @@ Module UsbDiagnostics
         AhidDevice.BufferOut(35) = CByte(&H7)     'Command Location
         Dim bytesOut As UInteger
         Dim writeStatus As Integer
+        Dim sent As Date = Now
         writeStatus = AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, 36, bytesOut)
 
-        While AhidDevice.completed = False    'waits for the completed flage from usb read routine
+        While AhidDevice.completed = False And reply_due(sent)    'waits for the completed flage from usb read routine
             System.Windows.Forms.Application.DoEvents() 'Keeps form active
         End While
 
@@ -69,9 +72,10 @@ Module UsbDiagnostics
         AhidDevice.BufferOut(35) = CByte(&H3)     'Command Location
         Dim bytesOut As UInteger
         Dim writeStatus As Integer
+        Dim sent As Date = Now
         writeStatus = AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, 36, bytesOut)
 
-        While AhidDevice.completed = False    'waits for the completed flage from usb read routine
+        While AhidDevice.completed = False And reply_due(sent)    'waits for the completed flage from usb read routine
             System.Windows.Forms.Application.DoEvents() 'Keeps form active
         End While
         ' Sorted only after the whole list has arrived, by the third column in ascending order.
@@ -88,5 +92,13 @@ Module UsbDiagnostics
             End If
         Next
         Return True
+    End Function
+
+    ''' <summary>
+    ''' Whether the reply to a report written at sent may still come: while the tester stays
+    ''' connected, for two seconds.
+    ''' </summary>
+    Public Function reply_due(ByVal sent As Date) As Boolean
+        Return AhidDevice.Connected And Now < sent.AddSeconds(2)
     End Function
 End Module

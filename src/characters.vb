@@ -115,7 +115,7 @@ Module characters
         char_array(27) = "Щ"
         char_array(28) = "Ъ"
         char_array(29) = "Ь"
-        char_array(30) = "З"
+        char_array(30) = "Э"
         char_array(31) = "Ю"
         char_array(32) = "Ы"
         char_array(33) = "Я"

@@ -122,21 +122,22 @@ Module updates
                 j = j + 1
                 num1 = num1 + 1
             End While
-            ' Cleared before the write so the wait below ends only on the response to this packet;
-            ' a value of 2 aborts the update.
+            ' Cleared before the write so the wait below ends only on the response to this packet,
+            ' or once it is no longer due; anything but 1 aborts the update.
             AhidDevice.buffercheck = 0
             AhidDevice.BufferOut(32) = j      'Number of bytes to write
 
+            Dim sent As Date = Now
             writeStatus = AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, 36, bytesOut)
 
             ' Progress counts bytes written, so the bar maximum has to allow 65535.
             Main.ProgressBar_Grain_Update.Value = CInt(num1)
             'wait for response
-            While AhidDevice.buffercheck = 0
+            While AhidDevice.buffercheck = 0 And UsbDiagnostics.reply_due(sent)
                 Application.DoEvents()
             End While
 
-            If AhidDevice.buffercheck = 2 Then
+            If AhidDevice.buffercheck <> 1 Then
                 ' Show an error 
                 Main.Label_grain_Status.Text = "Update failed!"
                 Main.Label_Grain_update_options.Hide()
@@ -163,11 +164,12 @@ Module updates
     ' This converts a base ten number to hex and breaks it into two bytes
     Public Function address_convert(number As Long, ByRef addresshigh As Byte, ByRef addresslow As Byte) As Boolean
         ' Pads the hex to four digits, then splits it: 300 is "12C", padded to "012C", giving high
-        ' &H01 and low &H2C.
+        ' &H01 and low &H2C. Only the last four digits count, so -50 is "FFCE".
         Dim hexaddr As String = Hex(number)     ' get the hex
         If Len(hexaddr) = 1 Then hexaddr = "000" & hexaddr
         If Len(hexaddr) = 2 Then hexaddr = "00" & hexaddr
         If Len(hexaddr) = 3 Then hexaddr = "0" & hexaddr
+        hexaddr = Right(hexaddr, 4)
         addresshigh = Val("&h" & Mid(hexaddr, 1, 2))
         addresslow = Val("&h" & Mid(hexaddr, 3, 2))
         Return True

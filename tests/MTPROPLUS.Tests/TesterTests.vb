@@ -32,6 +32,16 @@ Public Class TesterTests
                  File.Delete(State)
                  Assert.True(WaitFor(Function() window.TextBox_USB.Text = "Device Disconnected!"))
                  Assert.Same(window.Connect_tab, window.TabControl.SelectedTab)
+
+                 ' During an update the tester may go away (into its bootloader): its tab stays.
+                 window = Connected_main()
+                 window.TabControl.SelectedTab = window.Software_tab
+                 tab_lock = sft_update
+                 File.Delete(State)
+                 Assert.True(WaitFor(Function() window.TextBox_USB.Text = "Device Disconnected!"))
+                 Dim shown = window.TabControl.SelectedTab
+                 tab_lock = 1
+                 Assert.Same(window.Software_tab, shown)
              End Sub)
     End Sub
 
@@ -62,6 +72,25 @@ Public Class TesterTests
                      row.Cells(0).Value = False
                  Next
                  Assert.Equal({"GRAIN SELECTION"}, Answering_boxes(Sub() Assert.False(grain.save_enabled_grains())))
+
+                 ' Unplugged, no reply comes: the waits end and each of the 54 writes is reported.
+                 window.DataGridView_Grain.Rows(0).Cells(0).Value = True
+                 File.Delete(State)
+                 Assert.True(WaitFor(Function() Not AhidDevice.Connected))
+                 Dim hung = False
+                 Using watchdog As New Timer
+                     watchdog.Interval = 20000
+                     AddHandler watchdog.Tick, Sub()
+                                                   hung = True
+                                                   watchdog.Interval = 10
+                                                   exteedata_received = True
+                                                   buffercheck = 2
+                                               End Sub
+                     watchdog.Start()
+                     grain.load_grain_order()
+                     Assert.Equal(54, Answering_boxes(Sub() grain.save_enabled_grains(), 54).Count)
+                 End Using
+                 Assert.False(hung)
              End Sub)
     End Sub
 
