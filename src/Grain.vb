@@ -49,7 +49,7 @@ Module grain
         ' Only the first grains_max entries of order are matched, and rows are only ever set to
         ' True, so rows that were already ticked stay ticked.
         For i = 0 To grains_max - 1
-            For j = 0 To grains_total - 1
+            For j = 0 To Main.DataGridView_Grain.Rows.Count - 1
                 If Main.DataGridView_Grain.Rows(j).Cells(1).Value = order(i) Then
                     Main.DataGridView_Grain.Rows(j).Cells(0).Value = True
                 End If
@@ -67,6 +67,7 @@ Module grain
         Dim j As Integer = 0
         Dim i_1 As Integer
         Dim grain_setup As Boolean
+        Dim saved As Boolean = True
         ' Enabled grains are packed into order in grid row order, with j counting them.
         For i_1 = 0 To grains_total - 1
             If Main.DataGridView_Grain.Rows(i_1).Cells(0).Value = True Then
@@ -103,7 +104,8 @@ Module grain
             Application.DoEvents()
         End While
         If buffercheck <> 1 Then
-            ' A write error is only reported; the remaining writes still go ahead.
+            ' A write error is reported and fails the save; the remaining writes still go ahead.
+            saved = False
             MessageBox.Show("error writing to eeprom", "error", MessageBoxButtons.OK)
         End If
         address = &HFFFE 'this marks that back up order has been saved
@@ -120,6 +122,7 @@ Module grain
             Application.DoEvents()
         End While
         If buffercheck <> 1 Then
+            saved = False
             MessageBox.Show("error writing to eeprom", "error", MessageBoxButtons.OK)
         End If
         ' The backup is written one byte per request, so this is 52 separate writes.
@@ -138,12 +141,13 @@ Module grain
                 Application.DoEvents()
             End While
             If buffercheck <> 1 Then
+                saved = False
                 MessageBox.Show("error writing to eeprom", "error", MessageBoxButtons.OK)
             End If
             address = address + 1
         Next
         enable_diag()
-        Return True
+        Return saved
     End Function
     Public Sub read_eeprom()
         Dim address As Long

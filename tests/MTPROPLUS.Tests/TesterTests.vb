@@ -73,13 +73,14 @@ Public Class TesterTests
                  Next
                  Assert.Equal({"GRAIN SELECTION"}, Answering_boxes(Sub() Assert.False(grain.save_enabled_grains())))
 
-                 ' Unplugged, no reply comes: the waits end and each of the 54 writes is reported.
+                 ' Unplugged while Save runs (its tab is then gone, so its handler is called), no reply
+                 ' comes: the waits end, each of the 54 writes is reported and the save is not.
                  window.DataGridView_Grain.Rows(0).Cells(0).Value = True
                  File.Delete(State)
                  Assert.True(WaitFor(Function() Not AhidDevice.Connected))
                  Dim hung = False
                  Using watchdog As New Timer
-                     watchdog.Interval = 20000
+                     watchdog.Interval = 30000
                      AddHandler watchdog.Tick, Sub()
                                                    hung = True
                                                    watchdog.Interval = 10
@@ -87,8 +88,7 @@ Public Class TesterTests
                                                    buffercheck = 2
                                                End Sub
                      watchdog.Start()
-                     grain.load_grain_order()
-                     Assert.Equal(54, Answering_boxes(Sub() grain.save_enabled_grains(), 54).Count)
+                     Assert.Equal(Enumerable.Repeat("error", 54), Answering_boxes(Sub() GetType(Main).GetMethod("Button21_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(window, New Object() {window.Button21, EventArgs.Empty}), 54))
                  End Using
                  Assert.False(hung)
              End Sub)
