@@ -8,7 +8,6 @@ Module grain
         Dim address_1, address_2 As Byte
         Dim length As UInteger
         Dim i As Integer
-        Dim grain_setup As Boolean
         ' The flag is cleared before the request goes out so that a reply to an earlier request is
         ' not read as this one.
         exteedata_received = False
@@ -19,7 +18,7 @@ Module grain
         ' A block is read as 32 bytes here and the remaining 20 after it, because 32 + 20 = 52.
         BufferOut(32) = 32
         Dim sent As Date = Now
-        grain_setup = AHid_Write(IntfTrans, BufferOut, 36, length)
+        AHid_Write(IntfTrans, BufferOut, 36, length)
         While exteedata_received = False And reply_due(sent)
             Application.DoEvents()
         End While
@@ -34,7 +33,7 @@ Module grain
         BufferOut(33) = address_2
         BufferOut(32) = 20
         sent = Now
-        grain_setup = AHid_Write(IntfTrans, BufferOut, 36, length)
+        AHid_Write(IntfTrans, BufferOut, 36, length)
         While exteedata_received = False And reply_due(sent)
             Application.DoEvents()
         End While
@@ -61,12 +60,10 @@ Module grain
         Dim address As Long
         Dim address_1, address_2 As Byte
         Dim length As UInteger
-        Dim error_check As String
         Dim i As Integer
         Dim check As String
         Dim j As Integer = 0
         Dim i_1 As Integer
-        Dim grain_setup As Boolean
         Dim saved As Boolean = True
         ' Enabled grains are packed into order in grid row order, with j counting them.
         For i_1 = 0 To grains_total - 1
@@ -77,8 +74,7 @@ Module grain
         Next
         If j = 0 Then
             check = "At least one grain must be selected!"
-            error_check = CStr(MessageBox.Show(check, "GRAIN SELECTION", MessageBoxButtons.OK, MessageBoxIcon.Exclamation))
-            If error_check = System.Windows.Forms.DialogResult.OK Then
+            If MessageBox.Show(check, "GRAIN SELECTION", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) = System.Windows.Forms.DialogResult.OK Then
                 ' Diagnostics must be turned back on here, because this is the only early exit
                 ' after disable_diag.
                 enable_diag()
@@ -99,7 +95,7 @@ Module grain
         grains_max = j
         buffercheck = 0
         Dim sent As Date = Now
-        grain_setup = AHid_Write(IntfTrans, BufferOut, 36, length)
+        AHid_Write(IntfTrans, BufferOut, 36, length)
         While buffercheck = 0 And reply_due(sent)
             Application.DoEvents()
         End While
@@ -117,7 +113,7 @@ Module grain
         BufferOut(0) = 1 'this denotes grain order is saved
         buffercheck = 0
         sent = Now
-        grain_setup = AHid_Write(IntfTrans, BufferOut, 36, length)
+        AHid_Write(IntfTrans, BufferOut, 36, length)
         While buffercheck = 0 And reply_due(sent)
             Application.DoEvents()
         End While
@@ -136,7 +132,7 @@ Module grain
             BufferOut(32) = 1
             buffercheck = 0
             sent = Now
-            grain_setup = AHid_Write(IntfTrans, BufferOut, 36, length)
+            AHid_Write(IntfTrans, BufferOut, 36, length)
             While buffercheck = 0 And reply_due(sent)
                 Application.DoEvents()
             End While
@@ -155,7 +151,6 @@ Module grain
         Dim length As UInteger
         Dim mydata(32) As Byte  'to store retrived values from a location
         Dim temp As Integer
-        Dim grain_setup As Boolean
 
         disable_diag()
         address = 33319
@@ -166,7 +161,7 @@ Module grain
         BufferOut(33) = address_2
         BufferOut(32) = 32
         Dim sent As Date = Now
-        grain_setup = AHid_Write(IntfTrans, BufferOut, 36, length)
+        AHid_Write(IntfTrans, BufferOut, 36, length)
         While exteedata_received = False And reply_due(sent)
             Application.DoEvents()
         End While
@@ -180,7 +175,6 @@ Module grain
         Dim address As Long
         Dim address_1, address_2 As Byte    'address_1 and address_2 represent the address value(address_2 = HB of address )
         Dim length As UInteger
-        Dim grain_order_setup As Boolean
         Dim i As Integer
 
         address = 65499
@@ -196,7 +190,7 @@ Module grain
             BufferOut(32) = 1
             buffercheck = 0
             Dim sent As Date = Now
-            grain_order_setup = AHid_Write(IntfTrans, BufferOut, 36, length)
+            AHid_Write(IntfTrans, BufferOut, 36, length)
             While buffercheck = 0 And reply_due(sent)
                 Application.DoEvents()
             End While

@@ -29,7 +29,7 @@ Partial Public Class Main
         'reset timer
         AhidDevice.update_timeout = 0
         'start timeout timer
-        Timer_update_timeout.Enabled = 1
+        Timer_update_timeout.Enabled = True
 
     End Sub
 
@@ -83,7 +83,6 @@ Partial Public Class Main
 
         Dim Title As String
         Dim Msg As String
-        Dim i As String
         Dim temp1 As Boolean
 
         If Val(AhidDevice.current_software_version) >= 12 Then
@@ -113,13 +112,13 @@ Partial Public Class Main
 
                 Msg = "Your changes have been saved!" ' Define message.
                 Title = "GRAINS ENABLED" ' Define title.
-                i = MessageBox.Show(Msg, Title, MessageBoxButtons.OK, MessageBoxIcon.Warning) ' Display message.
+                MessageBox.Show(Msg, Title, MessageBoxButtons.OK, MessageBoxIcon.Warning) ' Display message.
 
             End If
         Else
             Msg = "In order to use this feature you must update your tester to the latest software version!" ' Define message.
             Title = "Feature not available!" ' Define title.
-            i = MessageBox.Show(Msg, Title, MessageBoxButtons.OK, MessageBoxIcon.Warning) ' Display message.
+            MessageBox.Show(Msg, Title, MessageBoxButtons.OK, MessageBoxIcon.Warning) ' Display message.
 
         End If
 

@@ -8,17 +8,15 @@ Module UsbDiagnostics
         AhidDevice.BufferOut(32) = 0              'Byte to Enable Diag
 
         Dim bytesOut As UInteger
-        Dim writeStatus As Integer
 
-        writeStatus = AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, 36, bytesOut)
+        AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, 36, bytesOut)
     End Sub
     Public Sub disable_diag()
         AhidDevice.BufferOut(35) = &H8            'Command Location
         AhidDevice.BufferOut(32) = &H1            'Byte to disable diag
 
         Dim bytesOut As UInteger
-        Dim writeStatus As Integer
-        writeStatus = AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, 36, bytesOut)
+        AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, 36, bytesOut)
 
     End Sub
     ''' <summary>
@@ -33,11 +31,10 @@ Module UsbDiagnostics
         ' this command.
         AhidDevice.completed = False      'neccessary to syncronize threads
 
-        AhidDevice.BufferOut(35) = CByte(&H4)     'Command Location
+        AhidDevice.BufferOut(35) = &H4     'Command Location
         Dim bytesOut As UInteger
-        Dim writeStatus As Integer
         Dim sent As Date = Now
-        writeStatus = AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, 36, bytesOut)
+        AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, 36, bytesOut)
 
         While AhidDevice.completed = False And reply_due(sent)                'waits for the completed flage from usb read routine
             System.Windows.Forms.Application.DoEvents() 'Keeps form active
@@ -51,11 +48,10 @@ Module UsbDiagnostics
 
         AhidDevice.completed = False      'neccessary to syncronize threads
 
-        AhidDevice.BufferOut(35) = CByte(&H7)     'Command Location
+        AhidDevice.BufferOut(35) = &H7     'Command Location
         Dim bytesOut As UInteger
-        Dim writeStatus As Integer
         Dim sent As Date = Now
-        writeStatus = AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, 36, bytesOut)
+        AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, 36, bytesOut)
 
         While AhidDevice.completed = False And reply_due(sent)    'waits for the completed flage from usb read routine
             System.Windows.Forms.Application.DoEvents() 'Keeps form active
@@ -69,11 +65,10 @@ Module UsbDiagnostics
         AhidDevice.completed = False      'neccessary to syncronize threads
         ' Restarts grain counting at 1 before the list is requested.
         AhidDevice.grain_ctr = 1          'used to keep track of grains
-        AhidDevice.BufferOut(35) = CByte(&H3)     'Command Location
+        AhidDevice.BufferOut(35) = &H3     'Command Location
         Dim bytesOut As UInteger
-        Dim writeStatus As Integer
         Dim sent As Date = Now
-        writeStatus = AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, 36, bytesOut)
+        AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, 36, bytesOut)
 
         While AhidDevice.completed = False And reply_due(sent)    'waits for the completed flage from usb read routine
             System.Windows.Forms.Application.DoEvents() 'Keeps form active

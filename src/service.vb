@@ -47,13 +47,12 @@ Module service
     ''' OverflowException for values outside 0 to 255.
     ''' </summary>
     Public Sub send_diag_data()
-        Dim lsb As Byte = Nothing
-        Dim msb As Byte = Nothing
+        Dim lsb As Byte
+        Dim msb As Byte
         Dim celldegree As String
         Dim cell_tempstr As String
         Dim numberstr As String
         Dim number As Long
-        Dim txlen As Integer
         Dim txBuffer(50) As Byte
         celldegree = "C"
 
@@ -195,7 +194,7 @@ Module service
         ' If socket connected send the buffer 
         If sockClient.IsConnected() Then
             ' Send the message to the public server
-            txlen = sockClient.Write(txBuffer, 50)
+            sockClient.Write(txBuffer, 50)
         End If
     End Sub
     Private Sub sockClient_OnConnect(ByVal sender As Object, ByVal e As System.EventArgs) Handles sockClient.OnConnect
@@ -222,10 +221,10 @@ Module service
             type = rxBuffer(36)
 
             If type = 1 Then
-                AhidDevice.grain_service = 1
+                AhidDevice.grain_service = True
             End If
             If type = 2 Then
-                AhidDevice.software_service = 1
+                AhidDevice.software_service = True
             End If
         End If
     End Sub

@@ -75,13 +75,12 @@ Module updates
         Dim num1 As Long
         Dim msb As Byte
         Dim lsb As Byte
-        Dim writeStatus As Boolean
         Dim bytesOut As UInteger
 
         'Open file and read into buffer array.
         file_status = My.Computer.FileSystem.FileExists(AhidDevice.grain_update_filename)
 
-        If file_status = 0 Then
+        If Not file_status Then
             'file does not exist
             ' Show an error 
             Main.Label_grain_Status.Text = "Update failed!"
@@ -128,7 +127,7 @@ Module updates
             AhidDevice.BufferOut(32) = j      'Number of bytes to write
 
             Dim sent As Date = Now
-            writeStatus = AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, 36, bytesOut)
+            AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, 36, bytesOut)
 
             ' Progress counts bytes written, so the bar maximum has to allow 65535.
             Main.ProgressBar_Grain_Update.Value = CInt(num1)
