@@ -18,7 +18,7 @@ Module grain
         ' A block is read as 32 bytes here and the remaining 20 after it, because 32 + 20 = 52.
         BufferOut(32) = 32
         Dim sent As Date = Now
-        AHid_Write(IntfTrans, BufferOut, 36, length)
+        AHid_Write(IntfTrans, BufferOut, ReportSize, length)
         While exteedata_received = False And reply_due(sent)
             Application.DoEvents()
         End While
@@ -33,7 +33,7 @@ Module grain
         BufferOut(33) = address_2
         BufferOut(32) = 20
         sent = Now
-        AHid_Write(IntfTrans, BufferOut, 36, length)
+        AHid_Write(IntfTrans, BufferOut, ReportSize, length)
         While exteedata_received = False And reply_due(sent)
             Application.DoEvents()
         End While
@@ -95,7 +95,7 @@ Module grain
         grains_max = j
         buffercheck = 0
         Dim sent As Date = Now
-        AHid_Write(IntfTrans, BufferOut, 36, length)
+        AHid_Write(IntfTrans, BufferOut, ReportSize, length)
         While buffercheck = 0 And reply_due(sent)
             Application.DoEvents()
         End While
@@ -113,7 +113,7 @@ Module grain
         BufferOut(0) = 1 'this denotes grain order is saved
         buffercheck = 0
         sent = Now
-        AHid_Write(IntfTrans, BufferOut, 36, length)
+        AHid_Write(IntfTrans, BufferOut, ReportSize, length)
         While buffercheck = 0 And reply_due(sent)
             Application.DoEvents()
         End While
@@ -132,7 +132,7 @@ Module grain
             BufferOut(32) = 1
             buffercheck = 0
             sent = Now
-            AHid_Write(IntfTrans, BufferOut, 36, length)
+            AHid_Write(IntfTrans, BufferOut, ReportSize, length)
             While buffercheck = 0 And reply_due(sent)
                 Application.DoEvents()
             End While
@@ -161,7 +161,7 @@ Module grain
         BufferOut(33) = address_2
         BufferOut(32) = 32
         Dim sent As Date = Now
-        AHid_Write(IntfTrans, BufferOut, 36, length)
+        AHid_Write(IntfTrans, BufferOut, ReportSize, length)
         While exteedata_received = False And reply_due(sent)
             Application.DoEvents()
         End While
@@ -190,7 +190,7 @@ Module grain
             BufferOut(32) = 1
             buffercheck = 0
             Dim sent As Date = Now
-            AHid_Write(IntfTrans, BufferOut, 36, length)
+            AHid_Write(IntfTrans, BufferOut, ReportSize, length)
             While buffercheck = 0 And reply_due(sent)
                 Application.DoEvents()
             End While

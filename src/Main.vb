@@ -60,7 +60,7 @@ Partial Public Class Main
         BufferOut(32) = 32
         buffercheck = 0
         Dim sent As Date = Now
-        AHid_Write(IntfTrans, BufferOut, 36, length)
+        AHid_Write(IntfTrans, BufferOut, ReportSize, length)
         While buffercheck = 0 And reply_due(sent)
             Application.DoEvents()
         End While
@@ -163,7 +163,7 @@ Partial Public Class Main
                 End Select
             Case AHID_DATARECEIVED
                 Dim bytesIn As UInteger
-                AHid_Read(IntfRec, BufferIn, 36, bytesIn)
+                AHid_Read(IntfRec, BufferIn, ReportSize, bytesIn)
                 Report_received()
                 AHid_Request(IntfRec)
         End Select

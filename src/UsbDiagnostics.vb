@@ -9,14 +9,14 @@ Module UsbDiagnostics
 
         Dim bytesOut As UInteger
 
-        AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, 36, bytesOut)
+        AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, AhidDevice.ReportSize, bytesOut)
     End Sub
     Public Sub disable_diag()
         AhidDevice.BufferOut(35) = &H8            'Command Location
         AhidDevice.BufferOut(32) = &H1            'Byte to disable diag
 
         Dim bytesOut As UInteger
-        AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, 36, bytesOut)
+        AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, AhidDevice.ReportSize, bytesOut)
 
     End Sub
     ''' <summary>
@@ -34,7 +34,7 @@ Module UsbDiagnostics
         AhidDevice.BufferOut(35) = &H4     'Command Location
         Dim bytesOut As UInteger
         Dim sent As Date = Now
-        AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, 36, bytesOut)
+        AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, AhidDevice.ReportSize, bytesOut)
 
         While AhidDevice.completed = False And reply_due(sent)                'waits for the completed flage from usb read routine
             System.Windows.Forms.Application.DoEvents() 'Keeps form active
@@ -51,7 +51,7 @@ Module UsbDiagnostics
         AhidDevice.BufferOut(35) = &H7     'Command Location
         Dim bytesOut As UInteger
         Dim sent As Date = Now
-        AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, 36, bytesOut)
+        AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, AhidDevice.ReportSize, bytesOut)
 
         While AhidDevice.completed = False And reply_due(sent)    'waits for the completed flage from usb read routine
             System.Windows.Forms.Application.DoEvents() 'Keeps form active
@@ -68,7 +68,7 @@ Module UsbDiagnostics
         AhidDevice.BufferOut(35) = &H3     'Command Location
         Dim bytesOut As UInteger
         Dim sent As Date = Now
-        AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, 36, bytesOut)
+        AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, AhidDevice.ReportSize, bytesOut)
 
         While AhidDevice.completed = False And reply_due(sent)    'waits for the completed flage from usb read routine
             System.Windows.Forms.Application.DoEvents() 'Keeps form active

@@ -4,7 +4,7 @@ Module updates
     ''' shown, and all result, warning and update controls are hidden.
     ''' </summary>
     Public Sub Startup_Grain_Updates()
-        AhidDevice.tab_lock = 1
+        AhidDevice.tab_lock = AhidDevice.normal
         Main.Button_Grain.Enabled = True
 
         Main.GroupBox_Chk_GRN_Updates.Show()
@@ -29,7 +29,7 @@ Module updates
     ''' first instruction are shown, the progress bar is zeroed, and everything else is hidden.
     ''' </summary>
     Public Sub Startup_Software_Updates()
-        AhidDevice.tab_lock = 1
+        AhidDevice.tab_lock = AhidDevice.normal
         Main.Button_CHK_Soft.Enabled = True
 
         Main.GroupBox_CHK_Soft_Updates.Show()
@@ -127,7 +127,7 @@ Module updates
             AhidDevice.BufferOut(32) = j      'Number of bytes to write
 
             Dim sent As Date = Now
-            AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, 36, bytesOut)
+            AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, AhidDevice.ReportSize, bytesOut)
 
             ' Progress counts bytes written, so the bar maximum has to allow 65535.
             Main.ProgressBar_Grain_Update.Value = CInt(num1)
