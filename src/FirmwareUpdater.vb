@@ -15,10 +15,10 @@ Module FirmwareUpdater
 
     Public Function ftp_scale_check() As Integer
 
-        Dim scale_file As String
-        Dim scale_file_name As String
-        Dim scale_local_fn As Integer
-        Dim scale_variable As String
+        Dim latest_model As String
+        Dim update_file_name As String
+        Dim file_number As Integer
+        Dim latest_version As String
 
         ftp_local_file = Application.StartupPath & "\" & current_grain_model & ".SCL"
         ftp_remote_file = current_grain_model & ".SCL"
@@ -28,23 +28,23 @@ Module FirmwareUpdater
             Return Error_Updates
         End If
         'read file to get name
-        scale_local_fn = FreeFile()
-        FileOpen(scale_local_fn, ftp_local_file, OpenMode.Input)
+        file_number = FreeFile()
+        FileOpen(file_number, ftp_local_file, OpenMode.Input)
 
-        scale_file = LineInput(scale_local_fn)
-        scale_variable = LineInput(scale_local_fn)
-        scale_file_name = LineInput(scale_local_fn)
-        FileClose(scale_local_fn)
-        Main.TextBox_Grain_Latest.Text = scale_file & "." & scale_variable
+        latest_model = LineInput(file_number)
+        latest_version = LineInput(file_number)
+        update_file_name = LineInput(file_number)
+        FileClose(file_number)
+        Main.TextBox_Grain_Latest.Text = latest_model & "." & latest_version
         If grain_service = True Then
-            scale_variable = "99"
+            latest_version = "99"
         End If
-        If (Val(scale_variable) > Val(current_grain_version)) Then
-            grain_update_filename = local_update_path(scale_file_name)
+        If (Val(latest_version) > Val(current_grain_version)) Then
+            grain_update_filename = local_update_path(update_file_name)
             If grain_update_filename Is Nothing Then
                 Return Error_Updates
             End If
-            If Not (ftpClient.GetFile(grain_update_filename, scale_file_name)) Then
+            If Not (ftpClient.GetFile(grain_update_filename, update_file_name)) Then
                 Return Error_Updates
             End If
             Return Yes_Updates
@@ -55,10 +55,10 @@ Module FirmwareUpdater
 
     Public Function ftp_software_check() As Integer
 
-        Dim scale_file As String
-        Dim scale_file_name As String
-        Dim scale_local_fn As Integer
-        Dim scale_variable As String
+        Dim latest_model As String
+        Dim update_file_name As String
+        Dim file_number As Integer
+        Dim latest_version As String
 
         ftp_local_file = Application.StartupPath & "\" & current_software_model & ".SFW"
         ftp_remote_file = current_software_model & ".SFW"
@@ -68,23 +68,23 @@ Module FirmwareUpdater
             Return Error_Updates
         End If
         'read file to get name
-        scale_local_fn = FreeFile()
-        FileOpen(scale_local_fn, ftp_local_file, OpenMode.Input)
+        file_number = FreeFile()
+        FileOpen(file_number, ftp_local_file, OpenMode.Input)
 
-        scale_file = LineInput(scale_local_fn)
-        scale_variable = LineInput(scale_local_fn)
-        scale_file_name = LineInput(scale_local_fn)
-        FileClose(scale_local_fn)
-        Main.TextBox_Software_Latest.Text = scale_file & "." & scale_variable
+        latest_model = LineInput(file_number)
+        latest_version = LineInput(file_number)
+        update_file_name = LineInput(file_number)
+        FileClose(file_number)
+        Main.TextBox_Software_Latest.Text = latest_model & "." & latest_version
         If software_service = True Then
-            scale_variable = "99"
+            latest_version = "99"
         End If
-        If (Val(scale_variable) > Val(current_software_version)) Then
-            software_update_filename = local_update_path(scale_file_name)
+        If (Val(latest_version) > Val(current_software_version)) Then
+            software_update_filename = local_update_path(update_file_name)
             If software_update_filename Is Nothing Then
                 Return Error_Updates
             End If
-            If Not (ftpClient.GetFile(software_update_filename, scale_file_name)) Then
+            If Not (ftpClient.GetFile(software_update_filename, update_file_name)) Then
                 Return Error_Updates
             End If
             Return Yes_Updates

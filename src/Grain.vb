@@ -5,20 +5,20 @@ Module grain
         ' Each language has a 52-byte order block starting at 33371, so language 2 starts at 33371
         ' + 52 = 33423.
         address = (33371 + (52 * (language - 1)))
-        Dim address_1, address_2 As Byte
-        Dim length As UInteger
+        Dim address_high, address_low As Byte
+        Dim bytesOut As UInteger
         Dim i As Integer
         ' The flag is cleared before the request goes out so that a reply to an earlier request is
         ' not read as this one.
         exteedata_received = False
         BufferOut(35) = 2
-        address_convert(address, address_1, address_2)
-        BufferOut(34) = address_1
-        BufferOut(33) = address_2
+        address_convert(address, address_high, address_low)
+        BufferOut(34) = address_high
+        BufferOut(33) = address_low
         ' A block is read as 32 bytes here and the remaining 20 after it, because 32 + 20 = 52.
         BufferOut(32) = 32
         Dim sent As Date = Now
-        AHid_Write(IntfTrans, BufferOut, ReportSize, length)
+        AHid_Write(IntfTrans, BufferOut, ReportSize, bytesOut)
         While exteedata_received = False And reply_due(sent)
             Application.DoEvents()
         End While
@@ -28,12 +28,12 @@ Module grain
         address = address + 32
         exteedata_received = False
         BufferOut(35) = 2
-        address_convert(address, address_1, address_2)
-        BufferOut(34) = address_1
-        BufferOut(33) = address_2
+        address_convert(address, address_high, address_low)
+        BufferOut(34) = address_high
+        BufferOut(33) = address_low
         BufferOut(32) = 20
         sent = Now
-        AHid_Write(IntfTrans, BufferOut, ReportSize, length)
+        AHid_Write(IntfTrans, BufferOut, ReportSize, bytesOut)
         While exteedata_received = False And reply_due(sent)
             Application.DoEvents()
         End While
@@ -58,17 +58,17 @@ Module grain
     Public Function save_enabled_grains() As Boolean
         disable_diag()
         Dim address As Long
-        Dim address_1, address_2 As Byte
-        Dim length As UInteger
+        Dim address_high, address_low As Byte
+        Dim bytesOut As UInteger
         Dim i As Integer
         Dim check As String
         Dim j As Integer = 0
-        Dim i_1 As Integer
+        Dim row As Integer
         Dim saved As Boolean = True
         ' Enabled grains are packed into order in grid row order, with j counting them.
-        For i_1 = 0 To grains_total - 1
-            If Main.DataGridView_Grain.Rows(i_1).Cells(0).Value = True Then
-                order(j) = Main.DataGridView_Grain.Rows(i_1).Cells(1).Value
+        For row = 0 To grains_total - 1
+            If Main.DataGridView_Grain.Rows(row).Cells(0).Value = True Then
+                order(j) = Main.DataGridView_Grain.Rows(row).Cells(1).Value
                 j = j + 1
             End If
         Next
@@ -86,16 +86,16 @@ Module grain
         order(j + 1) = 52
         ' This is one count byte per language, so language 1 writes to 65499.
         address = 65499 + (language - 1) 'use this to save the gran order in EEPROM
-        address_convert(address, address_1, address_2)
+        address_convert(address, address_high, address_low)
         BufferOut(35) = 1
-        BufferOut(34) = address_1
-        BufferOut(33) = address_2
+        BufferOut(34) = address_high
+        BufferOut(33) = address_low
         BufferOut(32) = 1
         BufferOut(0) = j
         grains_max = j
         buffercheck = 0
         Dim sent As Date = Now
-        AHid_Write(IntfTrans, BufferOut, ReportSize, length)
+        AHid_Write(IntfTrans, BufferOut, ReportSize, bytesOut)
         While buffercheck = 0 And reply_due(sent)
             Application.DoEvents()
         End While
@@ -105,15 +105,15 @@ Module grain
             MessageBox.Show("error writing to eeprom", "error", MessageBoxButtons.OK)
         End If
         address = &HFFFE 'this marks that back up order has been saved
-        address_convert(address, address_1, address_2)
+        address_convert(address, address_high, address_low)
         BufferOut(35) = 1
-        BufferOut(34) = address_1
-        BufferOut(33) = address_2
+        BufferOut(34) = address_high
+        BufferOut(33) = address_low
         BufferOut(32) = 1
         BufferOut(0) = 1 'this denotes grain order is saved
         buffercheck = 0
         sent = Now
-        AHid_Write(IntfTrans, BufferOut, ReportSize, length)
+        AHid_Write(IntfTrans, BufferOut, ReportSize, bytesOut)
         While buffercheck = 0 And reply_due(sent)
             Application.DoEvents()
         End While
@@ -125,14 +125,14 @@ Module grain
         address = 33371 + (52 * (language - 1)) 'use this to back up the gran order in EEPROM
         For i = 0 To 51
             BufferOut(0) = order(i)
-            address_convert(address, address_1, address_2)
+            address_convert(address, address_high, address_low)
             BufferOut(35) = 1
-            BufferOut(34) = address_1
-            BufferOut(33) = address_2
+            BufferOut(34) = address_high
+            BufferOut(33) = address_low
             BufferOut(32) = 1
             buffercheck = 0
             sent = Now
-            AHid_Write(IntfTrans, BufferOut, ReportSize, length)
+            AHid_Write(IntfTrans, BufferOut, ReportSize, bytesOut)
             While buffercheck = 0 And reply_due(sent)
                 Application.DoEvents()
             End While
@@ -147,8 +147,8 @@ Module grain
     End Function
     Public Sub read_eeprom()
         Dim address As Long
-        Dim address_1, address_2 As Byte    'address_1 and address_2 represent the address value(address_2 = HB of address )
-        Dim length As UInteger
+        Dim address_high, address_low As Byte
+        Dim bytesOut As UInteger
         Dim mydata(32) As Byte  'to store retrived values from a location
         Dim temp As Integer
 
@@ -156,12 +156,12 @@ Module grain
         address = 33319
         exteedata_received = False
         BufferOut(35) = 2
-        address_convert(address, address_1, address_2)
-        BufferOut(34) = address_1
-        BufferOut(33) = address_2
+        address_convert(address, address_high, address_low)
+        BufferOut(34) = address_high
+        BufferOut(33) = address_low
         BufferOut(32) = 32
         Dim sent As Date = Now
-        AHid_Write(IntfTrans, BufferOut, ReportSize, length)
+        AHid_Write(IntfTrans, BufferOut, ReportSize, bytesOut)
         While exteedata_received = False And reply_due(sent)
             Application.DoEvents()
         End While
@@ -173,8 +173,8 @@ Module grain
     Public Sub update_eeprom()
         disable_diag()
         Dim address As Long
-        Dim address_1, address_2 As Byte    'address_1 and address_2 represent the address value(address_2 = HB of address )
-        Dim length As UInteger
+        Dim address_high, address_low As Byte
+        Dim bytesOut As UInteger
         Dim i As Integer
 
         address = 65499
@@ -183,14 +183,14 @@ Module grain
         ' bytes save_enabled_grains writes for languages 1 to 7.
         For i = 0 To 6
             BufferOut(0) = grains_total
-            address_convert(address, address_1, address_2)
+            address_convert(address, address_high, address_low)
             BufferOut(35) = 1
-            BufferOut(34) = address_1
-            BufferOut(33) = address_2
+            BufferOut(34) = address_high
+            BufferOut(33) = address_low
             BufferOut(32) = 1
             buffercheck = 0
             Dim sent As Date = Now
-            AHid_Write(IntfTrans, BufferOut, ReportSize, length)
+            AHid_Write(IntfTrans, BufferOut, ReportSize, bytesOut)
             While buffercheck = 0 And reply_due(sent)
                 Application.DoEvents()
             End While

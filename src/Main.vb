@@ -40,7 +40,7 @@ Partial Public Class Main
     ''' </summary>
     Private Sub Button_Name_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Name.Click
         Dim name As String = TextBox_First.Text.ToUpper().PadRight(16).Substring(0, 16) & TextBox_Last.Text.ToUpper().PadRight(16).Substring(0, 16)
-        Dim length As UInteger
+        Dim bytesOut As UInteger
         Dim i As Integer
 
         For Each character As Char In name
@@ -60,7 +60,7 @@ Partial Public Class Main
         BufferOut(32) = 32
         buffercheck = 0
         Dim sent As Date = Now
-        AHid_Write(IntfTrans, BufferOut, ReportSize, length)
+        AHid_Write(IntfTrans, BufferOut, ReportSize, bytesOut)
         While buffercheck = 0 And reply_due(sent)
             Application.DoEvents()
         End While
@@ -83,7 +83,7 @@ Partial Public Class Main
 
         Dim Title As String
         Dim Msg As String
-        Dim temp1 As Boolean
+        Dim saved As Boolean
 
         If Val(AhidDevice.current_software_version) >= 12 Then
             ' The counter is zeroed before the timer starts, so the wait below always lasts six
@@ -93,7 +93,7 @@ Partial Public Class Main
             PictureBox_gears.Show()
             Label_working.Show()
 
-            temp1 = MTPRO_PLUS.grain.save_enabled_grains()
+            saved = MTPRO_PLUS.grain.save_enabled_grains()
             Me.DataGridView_Grain.Rows.Clear() 'Clears the datagrid before new search
             UsbDiagnostics.get_info()
             UsbDiagnostics.get_grains()
@@ -108,7 +108,7 @@ Partial Public Class Main
             Timer_working.Enabled = False
             PictureBox_gears.Hide()
             Label_working.Hide()
-            If temp1 = True Then
+            If saved = True Then
 
                 Msg = "Your changes have been saved!" ' Define message.
                 Title = "GRAINS ENABLED" ' Define title.

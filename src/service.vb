@@ -22,15 +22,15 @@ Module service
         sockClient.Secure = False
 
         ' See if user gave dealer a code for site /Port
-        Dim strval As Integer
-        strval = Val(Main.TextBox_SRV_number.Text)
-        If strval < 1 Then
+        Dim port As Integer
+        port = Val(Main.TextBox_SRV_number.Text)
+        If port < 1 Then
             MessageBox.Show("To use this feature you must first contact customer service please refer to your user manual.", "CONTACT CUSTOMER SERVICE", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If
 
         ' Try to connect to service host if failed throw message
-        If Not sockClient.Connect(AhidDevice.service_host, strval, 30) Then
+        If Not sockClient.Connect(AhidDevice.service_host, port, 30) Then
             MsgBox(sockClient.LastErrorString, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
             Exit Sub
         End If

@@ -72,7 +72,7 @@ Module updates
         UsbDiagnostics.disable_diag()
 
         Dim j As Byte
-        Dim num1 As Long
+        Dim address As Long
         Dim msb As Byte
         Dim lsb As Byte
         Dim bytesOut As UInteger
@@ -103,23 +103,23 @@ Module updates
         ' So Loop through the 64KB of Eeprom
         ' The format for the buffer is ADR7,ADR15,ADR23,KEY1,KEY0,DATA0,DATA1...DATA31,CNT
         ' We send each write of data to the Eeprom with a count of the number of bytes
-        num1 = 0
+        address = 0
         ' Covers addresses 0 to &HFFFE. 2047 full packets reach 65504, and the last packet carries
         ' the remaining 31 bytes. The file must hold at least &HFFFF bytes, or reading EEBuffer
         ' throws.
-        While num1 < &HFFFF
-            address_convert(num1, msb, lsb)
-            ' The address is set before the data loop advances num1, so each packet carries the
+        While address < &HFFFF
+            address_convert(address, msb, lsb)
+            ' The packet's address is set before the data loop advances address, so each packet carries the
             ' address of its first byte.
             AhidDevice.BufferOut(35) = 1      ' ADR7
             AhidDevice.BufferOut(34) = msb    ' ADR15
             AhidDevice.BufferOut(33) = lsb    ' ADR23
             'Write 32 bytes or up to the last address
             j = 0
-            While j < &H20 And num1 < &HFFFF
-                AhidDevice.BufferOut(j) = AhidDevice.EEBuffer(num1)
+            While j < &H20 And address < &HFFFF
+                AhidDevice.BufferOut(j) = AhidDevice.EEBuffer(address)
                 j = j + 1
-                num1 = num1 + 1
+                address = address + 1
             End While
             ' Cleared before the write so the wait below ends only on the response to this packet,
             ' or once it is no longer due; anything but 1 aborts the update.
@@ -130,7 +130,7 @@ Module updates
             AhidDevice.AHid_Write(AhidDevice.IntfTrans, AhidDevice.BufferOut, AhidDevice.ReportSize, bytesOut)
 
             ' Progress counts bytes written, so the bar maximum has to allow 65535.
-            Main.ProgressBar_Grain_Update.Value = CInt(num1)
+            Main.ProgressBar_Grain_Update.Value = CInt(address)
             'wait for response
             While AhidDevice.buffercheck = 0 And UsbDiagnostics.reply_due(sent)
                 Application.DoEvents()
