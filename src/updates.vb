@@ -109,8 +109,8 @@ Module updates
         ' throws.
         While address < &HFFFF
             address_convert(address, msb, lsb)
-            ' The packet's address is set before the data loop advances address, so each packet carries the
-            ' address of its first byte.
+            ' The packet's address is set before the data loop advances address, so each packet
+            ' carries the address of its first byte.
             AhidDevice.BufferOut(35) = 1      ' ADR7
             AhidDevice.BufferOut(34) = msb    ' ADR15
             AhidDevice.BufferOut(33) = lsb    ' ADR23
